@@ -1,0 +1,3 @@
+Public Class Test2
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Test3
+
+End Class
