@@ -1,8 +1,7 @@
 Public Class Test1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Default maximum is 100, so this fills the bar.
-        ProgressBar1.Increment(100)
+        ProgressBar1.Increment(ProgressBar1.Maximum)
         Timer1.Start()
     End Sub
 
